@@ -1,0 +1,9 @@
+''' <summary>
+''' RFID about window; its text and images come from resources in the designer file.
+''' </summary>
+Public Class Form4
+    Private Sub Form4_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+
+    End Sub
+
+End Class

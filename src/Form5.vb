@@ -1,0 +1,9 @@
+''' <summary>
+''' About window for the CS-27 probe; all content is set in the designer file.
+''' </summary>
+Public Class Form5
+    Private Sub Form5_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+
+    End Sub
+
+End Class
