@@ -21,7 +21,7 @@ Public Class Form2
     End Sub
 
     Private Sub Form2_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        Application.Exit()
+        End
     End Sub
 
     Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
@@ -101,7 +101,7 @@ Public Class Form2
     End Sub
 
     Private Sub WyjscieToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles WyjscieToolStripMenuItem.Click
-        Application.Exit()
+        End
     End Sub
 
     Private Sub OProgramieToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles OProgramieToolStripMenuItem.Click
@@ -111,7 +111,7 @@ Public Class Form2
     Private Sub PomocDoProgramuToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PomocDoProgramuToolStripMenuItem.Click
         Dim plik As String = System.IO.Path.Combine(System.IO.Path.GetTempPath(), "Pomoc_RFIDReader.pdf")
         System.IO.File.WriteAllBytes(plik, My.Resources.Pomoc_RFIDReader)
-        Process.Start(plik)
+        Otworz(plik)
     End Sub
 
 End Class

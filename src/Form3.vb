@@ -32,7 +32,7 @@ Public Class Form3
     End Sub
 
     Private Sub Form3_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        Application.Exit()
+        End
     End Sub
 
     Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
@@ -153,7 +153,7 @@ Public Class Form3
     End Sub
 
     Private Sub WyjscieToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles WyjscieToolStripMenuItem.Click
-        Application.Exit()
+        End
     End Sub
 
     Private Sub OProgramieToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles OProgramieToolStripMenuItem.Click
@@ -162,7 +162,7 @@ Public Class Form3
 
     ' The CS27 guide is a file shipped beside the program.
     Private Sub PomocDoProgramuToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PomocDoProgramuToolStripMenuItem.Click
-        Process.Start(System.IO.Path.Combine(Application.StartupPath, "Pomoc_CS27Reader.pdf"))
+        Otworz(System.IO.Path.Combine(Application.StartupPath, "Pomoc_CS27Reader.pdf"))
     End Sub
 
 End Class

@@ -267,4 +267,15 @@ Module Module1
         Form5.Label2.Text = "Schemat elektryczny sondy poziomu paliwa typu CS-27"
     End Sub
 
+    ''' <summary>
+    ''' Opens a guide in the system's viewer: Windows finds it by its file type, elsewhere xdg-open.
+    ''' </summary>
+    Public Sub Otworz(ByVal plik As String)
+        If Environment.OSVersion.Platform = PlatformID.Unix Then
+            Process.Start("xdg-open", """" & plik & """")
+        Else
+            Process.Start(plik)
+        End If
+    End Sub
+
 End Module
