@@ -42,16 +42,17 @@ Public Class Form3
 
     ''' <summary>
     ''' Sends function fun with its parameter to the address in TextBox1; for an invalid address
-    ''' text Test_adresu shows its message and nothing is sent.
+    ''' text Test_adresu shows its message, nothing is sent and the result is False.
     ''' </summary>
-    Friend Sub Wyslij_rozkaz(ByVal fun As Byte, ByVal par As Integer)
+    Friend Function Wyslij_rozkaz(ByVal fun As Byte, ByVal par As Integer) As Boolean
         Test_adresu()
-        If TextBox1.Text <> "" And Not IsNumeric(TextBox1.Text) Then Exit Sub
+        If TextBox1.Text <> "" And Not IsNumeric(TextBox1.Text) Then Return False
         RamkaN_fun = fun
         RamkaN_par_lo = par And 255
         RamkaN_par_hi = (par \ 256) And 255
         Ramka_nad()
-    End Sub
+        Return True
+    End Function
 
     Private Sub cmd_odczytaj1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmd_odczytaj1.Click
         TextBox1.Text = ""
@@ -61,16 +62,17 @@ Public Class Form3
     Private Sub cmd_start1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmd_start1.Click
         If cmd_start1.Text = "START" Then
             cmd_start1.Text = "STOP"
-            Timer3.Enabled = True
-            Wyslij_rozkaz(FUN_POMIAR, 0)
+            Timer3_Tick(sender, e)
         Else
             cmd_start1.Text = "START"
             Timer3.Enabled = False
         End If
     End Sub
 
+    ' One measurement a period; an address that can't be sent to ends the cycle.
     Private Sub Timer3_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer3.Tick
-        Wyslij_rozkaz(FUN_POMIAR, 0)
+        Timer3.Enabled = False
+        If Wyslij_rozkaz(FUN_POMIAR, 0) Then Timer3.Enabled = True Else cmd_start1.Text = "START"
     End Sub
 
     Private Sub cmd_WYSLIJ_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmd_WYSLIJ.Click

@@ -3,7 +3,7 @@
 ''' </summary>
 Public Class Form5
     Private Sub Form5_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-
+        If Flaga_przel = 1 Then CS27_etykiety_ang()
     End Sub
 
 End Class
