@@ -46,7 +46,7 @@ Public Class Form3
     ''' </summary>
     Friend Function Wyslij_rozkaz(ByVal fun As Byte, ByVal par As Integer) As Boolean
         Test_adresu()
-        If TextBox1.Text <> "" And Not IsNumeric(TextBox1.Text) Then Return False
+        If TextBox1.Text <> "" And Not (IsNumeric(TextBox1.Text) AndAlso CDbl(TextBox1.Text) >= 0 AndAlso CDbl(TextBox1.Text) <= 65535) Then Return False
         RamkaN_fun = fun
         RamkaN_par_lo = par And 255
         RamkaN_par_hi = (par \ 256) And 255

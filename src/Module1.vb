@@ -120,17 +120,17 @@ Module Module1
             Adres_aktualny_Lo = Adres_aktualny And 255
             RamkaN_adr_lo = Adres_aktualny_Lo
             RamkaN_adr_hi = Adres_aktualny_Hi
-        ElseIf Form3.TextBox1.Text <> "" And IsNumeric(Form3.TextBox1.Text) Then
-            ' For example, 300 gives Hi 1 and Lo 44. CUShort raises OverflowException for text
-            ' outside 0 to 65535 and rounds fractions.
+        ElseIf Form3.TextBox1.Text <> "" And IsNumeric(Form3.TextBox1.Text) AndAlso CDbl(Form3.TextBox1.Text) >= 0 AndAlso CDbl(Form3.TextBox1.Text) <= 65535 Then
+            ' For example, 300 gives Hi 1 and Lo 44. Numbers outside 0 to 65535 get the message
+            ' below; CUShort rounds fractions.
             Adres_aktualny = CUShort(Form3.TextBox1.Text)         'obecny adres sondy
             Adres_aktualny_Hi = Adres_aktualny \ 256
             Adres_aktualny_Lo = Adres_aktualny And 255
             RamkaN_adr_lo = Adres_aktualny_Lo
             RamkaN_adr_hi = Adres_aktualny_Hi
         Else
-            ' On invalid text the address bytes keep their previous values, and the caller gets no
-            ' failure signal.
+            ' On invalid or out-of-range text the address bytes keep their previous values, and the
+            ' caller gets no failure signal.
             If Flaga_przel = 0 Then
                 MessageBox.Show("Brak właściwego adresu sondy !" & vbLf & "Odczytaj adres sondy i powtórz polecenie.", "Komunikat informacyjny")
             Else

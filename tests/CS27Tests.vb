@@ -59,6 +59,10 @@ Public Class CS27Tests
                    f.cmd_start1.PerformClick()
                    Assert.Equal("START", f.cmd_start1.Text)
                    Assert.False(f.Timer3.Enabled)
+                   f.TextBox1.Text = "70000"
+                   Assert.Equal("Komunikat informacyjny", Komunikat(Sub() f.cmd_start1.PerformClick()))
+                   Assert.Equal("START", f.cmd_start1.Text)
+                   Assert.False(f.Timer3.Enabled)
                End Sub)
     End Sub
 

@@ -44,6 +44,20 @@ Friend Module Ui
         Return True
     End Function
 
+    ''' <summary>Runs the action, closes the message box that it shows and returns its title.</summary>
+    Function Komunikat(ByVal akcja As Action) As String
+        Dim tytul As String = Nothing
+        Dim zegar As New Timer With {.Interval = 100, .Enabled = True}
+        AddHandler zegar.Tick, Sub()
+                                   For Each okno As Form In System.Windows.Forms.Application.OpenForms
+                                       If okno.Modal Then tytul = okno.Text : okno.Close() : Exit For
+                                   Next
+                               End Sub
+        akcja()
+        zegar.Dispose()
+        Return tytul
+    End Function
+
     ''' <summary>Clicks a control that has no PerformClick, such as a flag picture.</summary>
     Sub Klik(ByVal c As Control)
         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
